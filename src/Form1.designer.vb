@@ -1,6 +1,659 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.GroupBoxPlanet = New System.Windows.Forms.GroupBox()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.CheckBoxStn12 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn11 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn10 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn9 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn8 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn7 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn6 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn4 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxStn1 = New System.Windows.Forms.CheckBox()
+        Me.LabelStn = New System.Windows.Forms.Label()
+        Me.CheckBoxJpt12 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt11 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt10 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt9 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt8 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt7 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt6 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt4 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt1 = New System.Windows.Forms.CheckBox()
+        Me.LabelJpt = New System.Windows.Forms.Label()
+        Me.CheckBoxVns12 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns11 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns10 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns9 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns8 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns7 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns6 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns4 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns1 = New System.Windows.Forms.CheckBox()
+        Me.LabelVns = New System.Windows.Forms.Label()
+        Me.CheckBoxMrs12 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs11 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs10 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs9 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs8 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs7 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs6 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs4 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs1 = New System.Windows.Forms.CheckBox()
+        Me.LabelMrs = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.CheckBoxStn13 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxJpt13 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxVns13 = New System.Windows.Forms.CheckBox()
+        Me.CheckBoxMrs13 = New System.Windows.Forms.CheckBox()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.TabPageText = New System.Windows.Forms.TabPage()
+        Me.GroupBox18 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.NumericUpDownSizeFun = New System.Windows.Forms.NumericUpDown()
+        Me.ComboBoxFontFun = New System.Windows.Forms.ComboBox()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.NumericUpDownSizeNichi = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownSizeGatsu = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownSizeJi = New System.Windows.Forms.NumericUpDown()
+        Me.ComboBoxFontNichi = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxFontGatsu = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxFontJi = New System.Windows.Forms.ComboBox()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.ComboBoxStyleSekkeiSekii = New System.Windows.Forms.ComboBox()
+        Me.NumericUpDownWidthSekkeiSekii = New System.Windows.Forms.NumericUpDown()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.ComboBoxStyleSekido = New System.Windows.Forms.ComboBox()
+        Me.NumericUpDownWidthSekido = New System.Windows.Forms.NumericUpDown()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.ComboBoxStyleKodo = New System.Windows.Forms.ComboBox()
+        Me.NumericUpDownWidthKodo = New System.Windows.Forms.NumericUpDown()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.NumericUpDownWidthKisetsu = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownWidthSeiza = New System.Windows.Forms.NumericUpDown()
+        Me.ComboBoxStyleKisetsu = New System.Windows.Forms.ComboBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.ComboBoxStyleSeiza = New System.Windows.Forms.ComboBox()
+        Me.NumericUpDownSizeM = New System.Windows.Forms.NumericUpDown()
+        Me.ComboBoxFontM = New System.Windows.Forms.ComboBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.ComboBoxFontS = New System.Windows.Forms.ComboBox()
+        Me.NumericUpDownSizeS = New System.Windows.Forms.NumericUpDown()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.NumericUpDownSizeL = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownSizeHoui = New System.Windows.Forms.NumericUpDown()
+        Me.ComboBoxFontL = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxFontHoui = New System.Windows.Forms.ComboBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.NumericUpDownSizeMoon = New System.Windows.Forms.NumericUpDown()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.ComboBoxFontMoon = New System.Windows.Forms.ComboBox()
+        Me.NumericUpDownSizeKisetsu = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownSizeKose = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownSizeSeiza = New System.Windows.Forms.NumericUpDown()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.ComboBoxFontSeiza = New System.Windows.Forms.ComboBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.ComboBoxFontKose = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxFontKisetsu = New System.Windows.Forms.ComboBox()
+        Me.TabPageShowColor = New System.Windows.Forms.TabPage()
+        Me.GroupBox20 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
+        Me.UserConColor2SpectrumM = New hayami7.UserConColor2()
+        Me.UserConColor2SpectrumO = New hayami7.UserConColor2()
+        Me.UserConColor2SpectrumK = New hayami7.UserConColor2()
+        Me.UserConColor2SpectrumB = New hayami7.UserConColor2()
+        Me.UserConColor2SpectrumG = New hayami7.UserConColor2()
+        Me.UserConColor2SpectrumA = New hayami7.UserConColor2()
+        Me.UserConColor2SpectrumF = New hayami7.UserConColor2()
+        Me.UsrConColorMoonKage = New hayami7.UsrConColor()
+        Me.UsrConColorSaturn = New hayami7.UsrConColor()
+        Me.UsrConColorVenus = New hayami7.UsrConColor()
+        Me.UsrConColorMars = New hayami7.UsrConColor()
+        Me.UsrConColorMoon = New hayami7.UsrConColor()
+        Me.UsrConColorJupiter = New hayami7.UsrConColor()
+        Me.UsrConColorAmanogawa = New hayami7.UsrConColor()
+        Me.UsrConColorKose = New hayami7.UsrConColor()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
+        Me.UsrConColorWaku = New hayami7.UsrConColor()
+        Me.UsrConColorSeizu = New hayami7.UsrConColor()
+        Me.UsrConColorMado = New hayami7.UsrConColor()
+        Me.TabPageTextColor = New System.Windows.Forms.TabPage()
+        Me.GroupBox19 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox17 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.UsrConColorGatsuNichi = New hayami7.UsrConColor()
+        Me.UsrConColorJiFun = New hayami7.UsrConColor()
+        Me.UsrConColorLineSekkeiSekii = New hayami7.UsrConColor()
+        Me.UsrConColorLineSekido = New hayami7.UsrConColor()
+        Me.UsrConColorLineKodo = New hayami7.UsrConColor()
+        Me.UsrConColorLineKisetsu = New hayami7.UsrConColor()
+        Me.UsrConColorLineSeiza = New hayami7.UsrConColor()
+        Me.UsrConColorS = New hayami7.UsrConColor()
+        Me.UsrConColorM = New hayami7.UsrConColor()
+        Me.UsrConColorL = New hayami7.UsrConColor()
+        Me.UsrConColorHoui = New hayami7.UsrConColor()
+        Me.UsrConColorNameMoon = New hayami7.UsrConColor()
+        Me.UsrConColorNameKisetsu = New hayami7.UsrConColor()
+        Me.UsrConColorNameKose = New hayami7.UsrConColor()
+        Me.UsrConColorNameSeiza = New hayami7.UsrConColor()
+        Me.TabPageOther = New System.Windows.Forms.TabPage()
+        Me.GroupBox21 = New System.Windows.Forms.GroupBox()
+        Me.CheckBoxKoseNum = New System.Windows.Forms.CheckBox()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.ComboBoxMonth = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxYear = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxShi = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxKen = New System.Windows.Forms.ComboBox()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.NewToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.OpenToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.SaveToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.ViewToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.toolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.DrawToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.LineToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.TextToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.UndoToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.ClearToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.toolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.HelpToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.ファイルFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.編集EToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ヘルプHToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
+        Me.HtbmlEditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Htbmlファイル保存ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Htbmlファイルを閉じるToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.PageSetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.eXitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.MadoUserTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MadoNanUserTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
+        Me.TextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.DrawToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.検索SToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WebToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DocToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.ComboBoxFontNameOnBar = New System.Windows.Forms.ComboBox()
+        Me.ComboBoxLineStyleOnBar = New System.Windows.Forms.ComboBox()
+        Me.NumericUpDownFontSizeOnBar = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownLineWidthOnBar = New System.Windows.Forms.NumericUpDown()
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.TabControlRight = New System.Windows.Forms.TabControl()
+        Me.TabPageZenten = New System.Windows.Forms.TabPage()
+        Me.TabPageZenMado = New System.Windows.Forms.TabPage()
+        Me.TabPageNanten = New System.Windows.Forms.TabPage()
+        Me.TabPageNanMado = New System.Windows.Forms.TabPage()
+        Me.TabPageHtbml = New System.Windows.Forms.TabPage()
+        Me.TabPageHome = New System.Windows.Forms.TabPage()
+        Me.TabPageDoc = New System.Windows.Forms.TabPage()
+        Me.PanelZenten = New System.Windows.Forms.Panel()
+        Me.PanelZentenMado = New System.Windows.Forms.Panel()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.PictureBoxZentenMado = New System.Windows.Forms.PictureBox()
+        Me.PanelZentenMadoKage = New System.Windows.Forms.Panel()
+        Me.PanelNanten = New System.Windows.Forms.Panel()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.PictureBoxNanten = New System.Windows.Forms.PictureBox()
+        Me.PanelNantenKage = New System.Windows.Forms.Panel()
+        Me.PanelNantenMado = New System.Windows.Forms.Panel()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.PictureBoxNantenMado = New System.Windows.Forms.PictureBox()
+        Me.PanelNantenMadoKage = New System.Windows.Forms.Panel()
+        Me.ToolStrip3 = New System.Windows.Forms.ToolStrip()
+        Me.TextBoxEditHtbml = New System.Windows.Forms.TextBox()
+        Me.ToolStripButtonNw = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonOp = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonSv = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator14 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButtonTbCl = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
+        Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
+        Me.ToolStripButtonBk = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonFw = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonRl = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonSt = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonHm = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripTextBoxAd = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripButtonGo = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButtonCl = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStrip6 = New System.Windows.Forms.ToolStrip()
+        Me.TextBoxDoc = New System.Windows.Forms.TextBox()
+        Me.ToolStripButtonDocClose = New System.Windows.Forms.ToolStripButton()
+        Me.TabPage11 = New System.Windows.Forms.TabPage()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.PictureBox5 = New System.Windows.Forms.PictureBox()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.TabPage12 = New System.Windows.Forms.TabPage()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.PictureBox6 = New System.Windows.Forms.PictureBox()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.TabPage13 = New System.Windows.Forms.TabPage()
+        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.PictureBox7 = New System.Windows.Forms.PictureBox()
+        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.TabPage14 = New System.Windows.Forms.TabPage()
+        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.PictureBox8 = New System.Windows.Forms.PictureBox()
+        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.TabPage15 = New System.Windows.Forms.TabPage()
+        Me.ToolStrip4 = New System.Windows.Forms.ToolStrip()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton()
+        Me.TabPage16 = New System.Windows.Forms.TabPage()
+        Me.ToolStrip5 = New System.Windows.Forms.ToolStrip()
+        Me.WebBrowser2 = New System.Windows.Forms.WebBrowser()
+        Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton6 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton7 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator15 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripButton10 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator16 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton11 = New System.Windows.Forms.ToolStripButton()
+        Me.TextBoxFilename = New System.Windows.Forms.TextBox()
+        Me.UsrOdCombo1 = New hayami7.UsrOdCombo()
+        Me.TabControlLeft = New System.Windows.Forms.TabControl()
+        Me.PictureBoxZenten = New System.Windows.Forms.PictureBox()
+        Me.TabPageShow = New System.Windows.Forms.TabPage()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox()
+        Me.NumericUpDownWidthWakuse = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownWidthMoon = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownWidthKose = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.NumericUpDownAmanogawaMitsudo = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownTokyu = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.NumericUpDownWakuWidth = New System.Windows.Forms.NumericUpDown()
+        Me.NumericUpDownSeiyaR = New System.Windows.Forms.NumericUpDown()
+        Me.TabPagePlanet = New System.Windows.Forms.TabPage()
+        CType(Me.PictureBoxZenten, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelZenten.SuspendLayout()
+        Me.TabControlLeft.SuspendLayout()
+        Me.TabPageShow.SuspendLayout()
+        Me.GroupBox12.SuspendLayout()
+        CType(Me.NumericUpDownWidthWakuse, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownWidthMoon, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownWidthKose, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox8.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        CType(Me.NumericUpDownAmanogawaMitsudo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownTokyu, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.NumericUpDownWakuWidth, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSeiyaR, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPagePlanet.SuspendLayout()
+        Me.GroupBoxPlanet.SuspendLayout()
+        Me.TabPageText.SuspendLayout()
+        Me.GroupBox18.SuspendLayout()
+        CType(Me.NumericUpDownSizeFun, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeNichi, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeGatsu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeJi, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox9.SuspendLayout()
+        CType(Me.NumericUpDownWidthSekkeiSekii, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownWidthSekido, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownWidthKodo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownWidthKisetsu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownWidthSeiza, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox7.SuspendLayout()
+        CType(Me.NumericUpDownSizeM, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeL, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeHoui, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox6.SuspendLayout()
+        CType(Me.NumericUpDownSizeMoon, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeKisetsu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeKose, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownSizeSeiza, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPageShowColor.SuspendLayout()
+        Me.GroupBox20.SuspendLayout()
+        Me.GroupBox15.SuspendLayout()
+        Me.GroupBox11.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.TabPageTextColor.SuspendLayout()
+        Me.GroupBox19.SuspendLayout()
+        Me.GroupBox17.SuspendLayout()
+        Me.GroupBox16.SuspendLayout()
+        Me.GroupBox14.SuspendLayout()
+        Me.TabPageOther.SuspendLayout()
+        Me.GroupBox21.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.NumericUpDownFontSizeOnBar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDownLineWidthOnBar, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StatusStrip1.SuspendLayout()
+        Me.TabControlRight.SuspendLayout()
+        Me.TabPageZenten.SuspendLayout()
+        Me.TabPageZenMado.SuspendLayout()
+        Me.PanelZentenMado.SuspendLayout()
+        CType(Me.PictureBoxZentenMado, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPageNanten.SuspendLayout()
+        Me.PanelNanten.SuspendLayout()
+        CType(Me.PictureBoxNanten, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPageNanMado.SuspendLayout()
+        Me.PanelNantenMado.SuspendLayout()
+        CType(Me.PictureBoxNantenMado, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPageHtbml.SuspendLayout()
+        Me.ToolStrip3.SuspendLayout()
+        Me.TabPageHome.SuspendLayout()
+        Me.ToolStrip2.SuspendLayout()
+        Me.TabPageDoc.SuspendLayout()
+        Me.ToolStrip6.SuspendLayout()
+        Me.TabPage11.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage12.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage13.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage14.SuspendLayout()
+        Me.Panel15.SuspendLayout()
+        CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage15.SuspendLayout()
+        Me.ToolStrip4.SuspendLayout()
+        Me.TabPage16.SuspendLayout()
+        Me.ToolStrip5.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'PanelZenten
+        '
+        Me.PanelZenten.AutoScroll = True
+        Me.PanelZenten.AutoScrollMargin = New System.Drawing.Size(1, 1)
+        Me.PanelZenten.BackColor = System.Drawing.Color.Gainsboro
+        Me.PanelZenten.Controls.Add(Me.PictureBoxZenten)
+        Me.PanelZenten.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelZenten.Location = New System.Drawing.Point(3, 3)
+        Me.PanelZenten.Name = "PanelZenten"
+        Me.PanelZenten.Size = New System.Drawing.Size(661, 586)
+        Me.PanelZenten.TabIndex = 37
+        '
+        'PictureBoxZenten
+        '
+        Me.PictureBoxZenten.BackColor = System.Drawing.Color.White
+        Me.PictureBoxZenten.Location = New System.Drawing.Point(10, 10)
+        Me.PictureBoxZenten.Margin = New System.Windows.Forms.Padding(0)
+        Me.PictureBoxZenten.Name = "PictureBoxZenten"
+        Me.PictureBoxZenten.Size = New System.Drawing.Size(182, 277)
+        Me.PictureBoxZenten.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBoxZenten.TabIndex = 7
+        Me.PictureBoxZenten.TabStop = False
+        '
+        'TabControlLeft
+        '
+        Me.TabControlLeft.Controls.Add(Me.TabPageShow)
+        Me.TabControlLeft.Controls.Add(Me.TabPageShowColor)
+        Me.TabControlLeft.Controls.Add(Me.TabPageText)
+        Me.TabControlLeft.Controls.Add(Me.TabPageTextColor)
+        Me.TabControlLeft.Controls.Add(Me.TabPagePlanet)
+        Me.TabControlLeft.Controls.Add(Me.TabPageOther)
+        Me.TabControlLeft.Location = New System.Drawing.Point(4, 126)
+        Me.TabControlLeft.Multiline = True
+        Me.TabControlLeft.Name = "TabControlLeft"
+        Me.TabControlLeft.SelectedIndex = 0
+        Me.TabControlLeft.Size = New System.Drawing.Size(234, 536)
+        Me.TabControlLeft.TabIndex = 42
+        '
+        'TabPageShow
+        '
+        Me.TabPageShow.Controls.Add(Me.GroupBox12)
+        Me.TabPageShow.Controls.Add(Me.GroupBox8)
+        Me.TabPageShow.Controls.Add(Me.GroupBox5)
+        Me.TabPageShow.Controls.Add(Me.GroupBox4)
+        Me.TabPageShow.Controls.Add(Me.GroupBox3)
+        Me.TabPageShow.Controls.Add(Me.GroupBox2)
+        Me.TabPageShow.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageShow.Name = "TabPageShow"
+        Me.TabPageShow.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPageShow.Size = New System.Drawing.Size(226, 492)
+        Me.TabPageShow.TabIndex = 0
+        Me.TabPageShow.Text = "表示"
+        Me.TabPageShow.UseVisualStyleBackColor = True
+        '
+        'GroupBox12
+        '
+        Me.GroupBox12.Controls.Add(Me.NumericUpDownWidthWakuse)
+        Me.GroupBox12.Controls.Add(Me.NumericUpDownWidthMoon)
+        Me.GroupBox12.Controls.Add(Me.NumericUpDownWidthKose)
+        Me.GroupBox12.Location = New System.Drawing.Point(3, 364)
+        Me.GroupBox12.Name = "GroupBox12"
+        Me.GroupBox12.Size = New System.Drawing.Size(220, 100)
+        Me.GroupBox12.TabIndex = 5
+        Me.GroupBox12.TabStop = False
+        Me.GroupBox12.Text = "GroupBox12"
+        '
+        'NumericUpDownWidthWakuse
+        '
+        Me.NumericUpDownWidthWakuse.Location = New System.Drawing.Point(10, 70)
+        Me.NumericUpDownWidthWakuse.Name = "NumericUpDownWidthWakuse"
+        Me.NumericUpDownWidthWakuse.Size = New System.Drawing.Size(37, 19)
+        Me.NumericUpDownWidthWakuse.TabIndex = 2
+        '
+        'NumericUpDownWidthMoon
+        '
+        Me.NumericUpDownWidthMoon.Location = New System.Drawing.Point(10, 44)
+        Me.NumericUpDownWidthMoon.Name = "NumericUpDownWidthMoon"
+        Me.NumericUpDownWidthMoon.Size = New System.Drawing.Size(37, 19)
+        Me.NumericUpDownWidthMoon.TabIndex = 1
+        '
+        'NumericUpDownWidthKose
+        '
+        Me.NumericUpDownWidthKose.Location = New System.Drawing.Point(10, 18)
+        Me.NumericUpDownWidthKose.Name = "NumericUpDownWidthKose"
+        Me.NumericUpDownWidthKose.Size = New System.Drawing.Size(37, 19)
+        Me.NumericUpDownWidthKose.TabIndex = 0
+        '
+        'GroupBox8
+        '
+        Me.GroupBox8.Location = New System.Drawing.Point(3, 298)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(220, 60)
+        Me.GroupBox8.TabIndex = 4
+        Me.GroupBox8.TabStop = False
+        Me.GroupBox8.Text = "GroupBox8"
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Location = New System.Drawing.Point(3, 232)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(220, 60)
+        Me.GroupBox5.TabIndex = 3
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "GroupBox5"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Location = New System.Drawing.Point(3, 166)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(220, 60)
+        Me.GroupBox4.TabIndex = 2
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "GroupBox4"
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.NumericUpDownAmanogawaMitsudo)
+        Me.GroupBox3.Controls.Add(Me.NumericUpDownTokyu)
+        Me.GroupBox3.Location = New System.Drawing.Point(3, 86)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(220, 74)
+        Me.GroupBox3.TabIndex = 1
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "GroupBox3"
+        '
+        'NumericUpDownAmanogawaMitsudo
+        '
+        Me.NumericUpDownAmanogawaMitsudo.Location = New System.Drawing.Point(10, 44)
+        Me.NumericUpDownAmanogawaMitsudo.Name = "NumericUpDownAmanogawaMitsudo"
+        Me.NumericUpDownAmanogawaMitsudo.Size = New System.Drawing.Size(37, 19)
+        Me.NumericUpDownAmanogawaMitsudo.TabIndex = 1
+        '
+        'NumericUpDownTokyu
+        '
+        Me.NumericUpDownTokyu.Location = New System.Drawing.Point(10, 18)
+        Me.NumericUpDownTokyu.Name = "NumericUpDownTokyu"
+        Me.NumericUpDownTokyu.Size = New System.Drawing.Size(37, 19)
+        Me.NumericUpDownTokyu.TabIndex = 0
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.NumericUpDownWakuWidth)
+        Me.GroupBox2.Controls.Add(Me.NumericUpDownSeiyaR)
+        Me.GroupBox2.Location = New System.Drawing.Point(3, 6)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(220, 74)
+        Me.GroupBox2.TabIndex = 0
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "GroupBox2"
+        '
+        'NumericUpDownWakuWidth
+        '
+        Me.NumericUpDownWakuWidth.Location = New System.Drawing.Point(10, 44)
+        Me.NumericUpDownWakuWidth.Name = "NumericUpDownWakuWidth"
+        Me.NumericUpDownWakuWidth.Size = New System.Drawing.Size(37, 19)
+        Me.NumericUpDownWakuWidth.TabIndex = 1
+        '
+        'NumericUpDownSeiyaR
+        '
+        Me.NumericUpDownSeiyaR.Location = New System.Drawing.Point(10, 18)
+        Me.NumericUpDownSeiyaR.Name = "NumericUpDownSeiyaR"
+        Me.NumericUpDownSeiyaR.Size = New System.Drawing.Size(37, 19)
+        Me.NumericUpDownSeiyaR.TabIndex = 0
+        '
+        'TabPagePlanet
+        '
+        Me.TabPagePlanet.Controls.Add(Me.GroupBoxPlanet)
+        Me.TabPagePlanet.Location = New System.Drawing.Point(4, 40)
+        Me.TabPagePlanet.Name = "TabPagePlanet"
+        Me.TabPagePlanet.Size = New System.Drawing.Size(226, 492)
+        Me.TabPagePlanet.TabIndex = 4
+        Me.TabPagePlanet.Text = "惑星"
+        Me.TabPagePlanet.UseVisualStyleBackColor = True
+        '
+        'GroupBoxPlanet
+        '
+        Me.GroupBoxPlanet.Controls.Add(Me.Label42)
+        Me.GroupBoxPlanet.Controls.Add(Me.CheckBoxStn13)
+        Me.GroupBoxPlanet.Controls.Add(Me.CheckBoxJpt13)
+        Me.GroupBoxPlanet.Controls.Add(Me.CheckBoxVns13)
+        Me.GroupBoxPlanet.Controls.Add(Me.CheckBoxMrs13)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label38)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label39)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label40)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label41)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label34)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label35)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label36)
+        Me.GroupBoxPlanet.Controls.Add(Me.Label37)
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         GroupBoxPlanet.Controls.Add(Me.Label33)
@@ -1356,4 +2009,348 @@ Partial Public Class Form1
         Label13.Size = New System.Drawing.Size(47, 12)
         Label13.TabIndex = 16
     End Sub
+    Friend WithEvents GroupBoxPlanet As System.Windows.Forms.GroupBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxStn12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStn1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelStn As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxJpt12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelJpt As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxVns12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelVns As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxMrs12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelMrs As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxStn13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxJpt13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVns13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxMrs13 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TabPageText As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownSizeFun As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxFontFun As System.Windows.Forms.ComboBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownSizeNichi As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownSizeGatsu As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownSizeJi As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxFontNichi As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFontGatsu As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFontJi As System.Windows.Forms.ComboBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxStyleSekkeiSekii As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownWidthSekkeiSekii As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxStyleSekido As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownWidthSekido As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxStyleKodo As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownWidthKodo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownWidthKisetsu As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownWidthSeiza As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxStyleKisetsu As System.Windows.Forms.ComboBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxStyleSeiza As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownSizeM As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxFontM As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxFontS As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownSizeS As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownSizeL As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownSizeHoui As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxFontL As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFontHoui As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownSizeMoon As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxFontMoon As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownSizeKisetsu As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownSizeKose As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownSizeSeiza As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxFontSeiza As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxFontKose As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFontKisetsu As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPageShowColor As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents UserConColor2SpectrumM As hayami7.UserConColor2
+    Friend WithEvents UserConColor2SpectrumO As hayami7.UserConColor2
+    Friend WithEvents UserConColor2SpectrumK As hayami7.UserConColor2
+    Friend WithEvents UserConColor2SpectrumB As hayami7.UserConColor2
+    Friend WithEvents UserConColor2SpectrumG As hayami7.UserConColor2
+    Friend WithEvents UserConColor2SpectrumA As hayami7.UserConColor2
+    Friend WithEvents UserConColor2SpectrumF As hayami7.UserConColor2
+    Friend WithEvents UsrConColorMoonKage As hayami7.UsrConColor
+    Friend WithEvents UsrConColorSaturn As hayami7.UsrConColor
+    Friend WithEvents UsrConColorVenus As hayami7.UsrConColor
+    Friend WithEvents UsrConColorMars As hayami7.UsrConColor
+    Friend WithEvents UsrConColorMoon As hayami7.UsrConColor
+    Friend WithEvents UsrConColorJupiter As hayami7.UsrConColor
+    Friend WithEvents UsrConColorAmanogawa As hayami7.UsrConColor
+    Friend WithEvents UsrConColorKose As hayami7.UsrConColor
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents UsrConColorWaku As hayami7.UsrConColor
+    Friend WithEvents UsrConColorSeizu As hayami7.UsrConColor
+    Friend WithEvents UsrConColorMado As hayami7.UsrConColor
+    Friend WithEvents TabPageTextColor As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents UsrConColorGatsuNichi As hayami7.UsrConColor
+    Friend WithEvents UsrConColorJiFun As hayami7.UsrConColor
+    Friend WithEvents UsrConColorLineSekkeiSekii As hayami7.UsrConColor
+    Friend WithEvents UsrConColorLineSekido As hayami7.UsrConColor
+    Friend WithEvents UsrConColorLineKodo As hayami7.UsrConColor
+    Friend WithEvents UsrConColorLineKisetsu As hayami7.UsrConColor
+    Friend WithEvents UsrConColorLineSeiza As hayami7.UsrConColor
+    Friend WithEvents UsrConColorS As hayami7.UsrConColor
+    Friend WithEvents UsrConColorM As hayami7.UsrConColor
+    Friend WithEvents UsrConColorL As hayami7.UsrConColor
+    Friend WithEvents UsrConColorHoui As hayami7.UsrConColor
+    Friend WithEvents UsrConColorNameMoon As hayami7.UsrConColor
+    Friend WithEvents UsrConColorNameKisetsu As hayami7.UsrConColor
+    Friend WithEvents UsrConColorNameKose As hayami7.UsrConColor
+    Friend WithEvents UsrConColorNameSeiza As hayami7.UsrConColor
+    Friend WithEvents TabPageOther As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxKoseNum As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxMonth As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxYear As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxShi As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxKen As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ViewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DrawToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LineToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TextToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents UndoToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ClearToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HelpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ファイルFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 編集EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ヘルプHToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HtbmlEditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Htbmlファイル保存ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Htbmlファイルを閉じるToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PageSetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents eXitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MadoUserTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MadoNanUserTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DrawToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 検索SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxFontNameOnBar As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxLineStyleOnBar As System.Windows.Forms.ComboBox
+    Friend WithEvents NumericUpDownFontSizeOnBar As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownLineWidthOnBar As System.Windows.Forms.NumericUpDown
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TabControlRight As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageZenten As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageZenMado As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageNanten As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageNanMado As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageHtbml As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageHome As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageDoc As System.Windows.Forms.TabPage
+    Friend WithEvents PanelZenten As System.Windows.Forms.Panel
+    Friend WithEvents PanelZentenMado As System.Windows.Forms.Panel
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBoxZentenMado As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelZentenMadoKage As System.Windows.Forms.Panel
+    Friend WithEvents PanelNanten As System.Windows.Forms.Panel
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBoxNanten As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelNantenKage As System.Windows.Forms.Panel
+    Friend WithEvents PanelNantenMado As System.Windows.Forms.Panel
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBoxNantenMado As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelNantenMadoKage As System.Windows.Forms.Panel
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents TextBoxEditHtbml As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripButtonNw As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonOp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSv As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonTbCl As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents ToolStripButtonBk As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonFw As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonRl As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonHm As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripTextBoxAd As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripButtonGo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonCl As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip6 As System.Windows.Forms.ToolStrip
+    Friend WithEvents TextBoxDoc As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripButtonDocClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStrip5 As System.Windows.Forms.ToolStrip
+    Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TextBoxFilename As System.Windows.Forms.TextBox
+    Friend WithEvents UsrOdCombo1 As hayami7.UsrOdCombo
+    Friend WithEvents TabControlLeft As System.Windows.Forms.TabControl
+    Friend WithEvents PictureBoxZenten As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageShow As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownWidthWakuse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownWidthMoon As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownWidthKose As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownAmanogawaMitsudo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownTokyu As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownWakuWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownSeiyaR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabPagePlanet As System.Windows.Forms.TabPage
 End Class
