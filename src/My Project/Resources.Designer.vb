@@ -15,8 +15,6 @@ Namespace My.Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
         '''<summary>
         '''  このクラスで使用されているキャッシュされた ResourceManager インスタンスを返します。
         '''</summary>
@@ -32,24 +30,11 @@ Namespace My.Resources
         End Property
 
         '''<summary>
-        '''  すべてについて、現在のスレッドの CurrentUICulture プロパティをオーバーライドします。
-        '''</summary>
-        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set(ByVal value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
-        End Property
-
-        '''<summary>
         '''  型 System.Drawing.Bitmap のローカライズされたリソースを検索します。
         '''</summary>
         Friend ReadOnly Property btn_view() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("btn_view", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("btn_view")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
