@@ -1,6 +1,6 @@
 Public Class Form1
 
-    'A4 用紙の幅 (mm) です。
-    Private Const A4Width As Integer = 210
+    '「天体・星図色」タブで色を選ぶ行の幅 (ピクセル) です。
+    Private Const ColorRowWidth As Integer = 210
 
 End Class
